@@ -22,7 +22,7 @@ Module CustomFont
             Dim _fptr As IntPtr = Marshal.AllocCoTaskMem(My.Resources.LCD_Solid.Length)
             ' AddMemoryFont needs a pointer, so the resource bytes go to unmanaged memory first.
             Marshal.Copy(My.Resources.LCD_Solid, 0, _fptr, My.Resources.LCD_Solid.Length)
-            _pfc.AddMemoryFont(_fptr, CInt(My.Resources.LCD_Solid.Length))
+            _pfc.AddMemoryFont(_fptr, My.Resources.LCD_Solid.Length)
             Marshal.FreeCoTaskMem(_fptr)
         Catch ex As Exception
         End Try
